@@ -1,0 +1,1 @@
+<%@ Application Inherits="BELVETRO.Global_asax" %>

@@ -1,0 +1,116 @@
+''' <summary>
+''' Uses the running site as a browser does: keeps cookies, follows redirects, and posts a page's
+''' form with its fields (hidden, text, ticked checkboxes) and the button that was pressed.
+''' </summary>
+Public Class Browser
+    Public Const Site As String = "http://127.0.0.1:8080"
+
+    Private ReadOnly Jar As New CookieContainer
+    Private ReadOnly Client As HttpClient
+
+    Public Property Url As Uri
+    Public Property Html As String = ""
+    Public Property Body As Byte()
+    Public Property Headers As Headers.HttpResponseHeaders
+    Public ReadOnly Property Redirects As New List(Of String)
+
+    Public Sub New()
+        Client = New HttpClient(New HttpClientHandler With {.CookieContainer = Jar, .AllowAutoRedirect = False})
+    End Sub
+
+    Public Sub SetCookie(name As String, value As String)
+        Jar.Add(New Uri(Site), New Cookie(name, value, "/"))
+    End Sub
+
+    Public Function CookieValue(name As String, path As String) As String
+        Dim c = Jar.GetCookies(New Uri(Site & path))(name)
+        Return If(c Is Nothing, Nothing, c.Value)
+    End Function
+
+    Public Function Open(path As String) As Browser
+        Redirects.Clear()
+        Return Send(New Uri(New Uri(Site), path), Nothing)
+    End Function
+
+    Private Function Send(target As Uri, form As List(Of KeyValuePair(Of String, String))) As Browser
+        Dim request As New HttpRequestMessage(If(form Is Nothing, HttpMethod.Get, HttpMethod.Post), target)
+        If form IsNot Nothing Then request.Content = New FormUrlEncodedContent(form)
+        Dim response = Client.Send(request)
+        Url = target
+        Headers = response.Headers
+        Body = response.Content.ReadAsByteArrayAsync().Result
+        Html = Encoding.UTF8.GetString(Body)
+        If CInt(response.StatusCode) = 302 Then
+            Redirects.Add(response.Headers.Location.OriginalString)
+            Return Send(New Uri(target, response.Headers.Location), Nothing)
+        End If
+        Assert.Equal(HttpStatusCode.OK, response.StatusCode)
+        Return Me
+    End Function
+
+    Private Shared Function Attr(tag As String, name As String) As String
+        Dim m = Regex.Match(tag, "\s" & name & "=""([^""]*)""")
+        Return If(m.Success, WebUtility.HtmlDecode(m.Groups(1).Value), Nothing)
+    End Function
+
+    Private Function Inputs() As IEnumerable(Of String)
+        Return Regex.Matches(Html, "<input[^>]*>").Select(Function(m) m.Value)
+    End Function
+
+    ''' <summary>Value of the input named name, Nothing where the page has none.</summary>
+    Public Function Field(name As String) As String
+        Dim tag = Inputs().FirstOrDefault(Function(t) Attr(t, "name") = name)
+        Return If(tag Is Nothing, Nothing, If(Attr(tag, "value"), ""))
+    End Function
+
+    Public Function Checked(name As String) As Boolean
+        Return Inputs().Any(Function(t) Attr(t, "name") = name AndAlso t.Contains("checked=""checked"""))
+    End Function
+
+    ''' <summary>Text of the element with this id (a label's span).</summary>
+    Public Function Text(id As String) As String
+        Dim m = Regex.Match(Html, "id=""" & id & """[^>]*>([^<]*)<")
+        Return If(m.Success, WebUtility.HtmlDecode(m.Groups(1).Value), Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Posts the form with the submit button pressed; changes set fields first (a checkbox given
+    ''' "" is unticked).
+    ''' </summary>
+    Public Function Post(button As String, Optional changes As Dictionary(Of String, String) = Nothing) As Browser
+        Dim values As New List(Of KeyValuePair(Of String, String))
+        For Each tag In Inputs()
+            Dim name = Attr(tag, "name")
+            If name Is Nothing OrElse tag.Contains("disabled=""disabled""") Then Continue For
+            Dim type = If(Attr(tag, "type"), "text")
+            Dim value = If(Attr(tag, "value"), If(type = "checkbox", "on", ""))
+            If type = "submit" AndAlso name <> button Then Continue For
+            If type = "checkbox" AndAlso Not tag.Contains("checked=""checked""") Then value = Nothing
+            If changes IsNot Nothing AndAlso changes.ContainsKey(name) Then value = If(type = "checkbox" AndAlso changes(name) = "", Nothing, changes(name))
+            If value IsNot Nothing Then values.Add(New KeyValuePair(Of String, String)(name, value))
+        Next
+        If changes IsNot Nothing Then
+            For Each c In changes.Where(Function(kv) kv.Value <> "" AndAlso Not values.Any(Function(v) v.Key = kv.Key))
+                values.Add(c)
+            Next
+        End If
+        Dim action = Attr(Regex.Match(Html, "<form[^>]*>").Value, "action")
+        Redirects.Clear()
+        Return Send(New Uri(Url, action), values)
+    End Function
+
+    ''' <summary>Ticks or unticks an auto-postback checkbox, as the page's onclick does.</summary>
+    Public Function Tick(name As String, ticked As Boolean) As Browser
+        Return Post(Nothing, New Dictionary(Of String, String) From {{name, If(ticked, "on", "")}, {"__EVENTTARGET", name}})
+    End Function
+
+    ''' <summary>
+    ''' What the page's script does after each response: while 処理 is set, it posts Button3.
+    ''' </summary>
+    Public Function RunSteps() As Browser
+        While Field("処理") <> "" AndAlso Html.Contains("id=""Button3""")
+            Post("Button3")
+        End While
+        Return Me
+    End Function
+End Class
