@@ -5,27 +5,39 @@
 Public Class Browser
     Public Const Site As String = "http://127.0.0.1:8080"
 
-    Private ReadOnly Jar As New CookieContainer
-    Private ReadOnly Client As HttpClient
+    Private Shared ReadOnly Client As New HttpClient(New HttpClientHandler With {.UseCookies = False, .AllowAutoRedirect = False})
+    ' name -> (path, value); a browser's document.cookie takes commas, which CookieContainer refuses
+    Private ReadOnly Cookies As New Dictionary(Of String, KeyValuePair(Of String, String))
 
     Public Property Url As Uri
     Public Property Html As String = ""
     Public Property Body As Byte()
-    Public Property Headers As Headers.HttpResponseHeaders
+    Public Property ContentHeaders As Headers.HttpContentHeaders
     Public ReadOnly Property Redirects As New List(Of String)
 
-    Public Sub New()
-        Client = New HttpClient(New HttpClientHandler With {.CookieContainer = Jar, .AllowAutoRedirect = False})
+    Public Sub SetCookie(name As String, value As String, Optional path As String = "/")
+        Cookies(name) = New KeyValuePair(Of String, String)(path, value)
     End Sub
 
-    Public Sub SetCookie(name As String, value As String)
-        Jar.Add(New Uri(Site), New Cookie(name, value, "/"))
-    End Sub
-
-    Public Function CookieValue(name As String, path As String) As String
-        Dim c = Jar.GetCookies(New Uri(Site & path))(name)
-        Return If(c Is Nothing, Nothing, c.Value)
+    Public Function CookieValue(name As String) As String
+        Return If(Cookies.ContainsKey(name), Cookies(name).Value, Nothing)
     End Function
+
+    Private Sub KeepCookies(response As HttpResponseMessage)
+        Dim lines As IEnumerable(Of String) = Nothing
+        If Not response.Headers.TryGetValues("Set-Cookie", lines) Then Return
+        For Each line In lines
+            Dim parts = line.Split(";"c).Select(Function(p) p.Trim()).ToArray()
+            Dim name = parts(0).Substring(0, parts(0).IndexOf("="c))
+            Dim path = parts.Where(Function(p) p.StartsWith("path=", StringComparison.OrdinalIgnoreCase)).Select(Function(p) p.Substring(5)).FirstOrDefault()
+            Dim expires = parts.Where(Function(p) p.StartsWith("expires=", StringComparison.OrdinalIgnoreCase)).Select(Function(p) DateTime.Parse(p.Substring(8))).FirstOrDefault()
+            If expires <> Nothing AndAlso expires < DateTime.Now Then
+                Cookies.Remove(name)
+            Else
+                SetCookie(name, parts(0).Substring(name.Length + 1), If(path, "/"))
+            End If
+        Next
+    End Sub
 
     Public Function Open(path As String) As Browser
         Redirects.Clear()
@@ -35,9 +47,12 @@ Public Class Browser
     Private Function Send(target As Uri, form As List(Of KeyValuePair(Of String, String))) As Browser
         Dim request As New HttpRequestMessage(If(form Is Nothing, HttpMethod.Get, HttpMethod.Post), target)
         If form IsNot Nothing Then request.Content = New FormUrlEncodedContent(form)
+        Dim sent = Cookies.Where(Function(c) target.AbsolutePath.StartsWith(c.Value.Key)).Select(Function(c) c.Key & "=" & c.Value.Value)
+        If sent.Any() Then request.Headers.Add("Cookie", String.Join("; ", sent))
         Dim response = Client.Send(request)
+        KeepCookies(response)
         Url = target
-        Headers = response.Headers
+        ContentHeaders = response.Content.Headers
         Body = response.Content.ReadAsByteArrayAsync().Result
         Html = Encoding.UTF8.GetString(Body)
         If CInt(response.StatusCode) = 302 Then
