@@ -128,7 +128,7 @@
   <asp:Button ID="DummyButton" runat="server" Style="display:none" OnClientClick="return false;" />
   <ajaxToolkit:ModalPopupExtender ID="確認YesNo" runat="server" TargetControlID="DummyButton" PopupControlID="pnl確認YesNo" />
   <ajaxToolkit:ModalPopupExtender ID="実行中" runat="server" TargetControlID="DummyButton" PopupControlID="実行中Dialog" />
-  <asp:Panel ID="pnl確認YesNo" runat="server">
+  <asp:Panel ID="pnl確認YesNo" runat="server" Style="position:fixed; top:30%; left:30%; padding:1em; background:white; border:1px solid black;">
     <asp:Panel ID="Panel9" runat="server">
       <asp:Panel ID="Panel5" runat="server"><asp:Label ID="Label3" runat="server" Text="確認" /></asp:Panel>
       <asp:Panel ID="Panel7" runat="server">
@@ -139,7 +139,7 @@
       </asp:Panel>
     </asp:Panel>
   </asp:Panel>
-  <asp:Panel ID="実行中Dialog" runat="server">
+  <asp:Panel ID="実行中Dialog" runat="server" Style="position:fixed; top:30%; left:30%; padding:1em; background:white; border:1px solid black;">
     <asp:Panel ID="panel99" runat="server"><asp:Image ID="Image2" runat="server" AlternateText="実行中" /></asp:Panel>
   </asp:Panel>
   <asp:Button ID="Button2" runat="server" Style="display:none" />

@@ -86,14 +86,14 @@ Public Class UfdMenuTests
         Dim b = OpenMenu().Post("全解除").Post("指定された条件で実行します")
         Assert.Equal("1", b.Field("MSG_KBN"))
         Assert.Equal("出力する保険者を選択して下さい。", b.Field("MSG_STR"))
-        Assert.Contains("id=""pnl確認YesNo"" style=""display:none;""", b.Html)
+        Assert.Matches("id=""pnl確認YesNo"" style=""[^""]*display:none;""", b.Html)
     End Sub
 
     <Fact>
     Public Sub RunAsksThenYesBuildsTheReviewAndOpensTheCheckScreen()
         Dim b = OpenMenu().Post("指定された条件で実行します")
         Assert.Equal("　　　　　　連携データを作成します。", b.Text("確認MES1"))
-        Assert.Contains("id=""pnl確認YesNo"" style=""display:block;""", b.Html)
+        Assert.Matches("id=""pnl確認YesNo"" style=""[^""]*display:block;""", b.Html)
         ' Yes: Button2, then the page script posts Button3 while 処理 is set
         b.Post("Button2")
         Assert.Equal("確認作成", b.Field("処理"))
@@ -106,7 +106,7 @@ Public Class UfdMenuTests
     Public Sub NoAfterTheFirstQuestionStaysOnTheMenu()
         Dim b = OpenMenu().Post("指定された条件で実行します").Post("Button4")
         Assert.Equal("", b.Field("処理"))
-        Assert.Contains("id=""pnl確認YesNo"" style=""display:none;""", b.Html)
+        Assert.Matches("id=""pnl確認YesNo"" style=""[^""]*display:none;""", b.Html)
         Assert.Equal("30", b.Text("KEN"))
     End Sub
 

@@ -24,6 +24,7 @@ http {
   server {
     listen 127.0.0.1:8080;
     root $top;
+    location = /favicon.ico { return 204; }
     location / {
       include /etc/nginx/fastcgi_params;
       fastcgi_param PATH_INFO "";
