@@ -1,3 +1,6 @@
+' The tests use one site and one database, as one user would: one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Uses the running site as a browser does: keeps cookies, follows redirects, and posts a page's
 ''' form with its fields (hidden, text, ticked checkboxes) and the button that was pressed.

@@ -27,6 +27,8 @@ Public Class NoufuChkTests
         Assert.Equal("50 ", b.Field("GC_09201"))
         Assert.Equal("0 ", b.Field("GA_12701"))
         Assert.Equal("1,234,567 ", b.Field("GA_03602"))
+        ' insurer 2: GC items of December and January; January is later in the fiscal year
+        Assert.Equal("1", b.Field("GC_TUKI02"))
         ' no data: no month, every amount 0
         Assert.Equal("0", b.Field("GA_TUKI03"))
         Assert.Equal("0 ", b.Field("GA_03603"))
@@ -51,8 +53,10 @@ Public Class NoufuChkTests
     End Sub
 
     <Fact>
-    Public Sub GoOnWritesAndSendsTheLinkageFile()
-        Dim b = OpenCheckScreen().Post("終了").RunSteps()
+    Public Sub GoOnWritesAndSendsTheLinkageFileWithTheTickedEarlierYears()
+        Dim b = UfdMenuTests.OpenMenu()
+        b.Post("指定された条件で実行します", New Dictionary(Of String, String) From {{"SAN2", ""}, {"SAN3", "on"}})
+        b.Post("Button2").RunSteps().Post("終了").RunSteps()
         Assert.Equal("　　　　連携データの作成を続けますか？", b.Text("確認MES1"))
         Assert.Equal("10", b.Field("確認番号"))
         b.Post("Button2").RunSteps()
@@ -61,7 +65,7 @@ Public Class NoufuChkTests
         Assert.Matches("attachment; filename=JSB04Y00101_SB04I001_JS_\d{14}\.CSV", name)
         Dim text = Encoding.GetEncoding("shift_jis").GetString(b.Body)
         Dim lines = text.Split(vbCrLf).Where(Function(l) l <> "").Select(Function(l) l.Split(","c)).ToArray()
-        ' the reviewed block and the SAN2 block (ticked by default), 30 insurers each
+        ' the reviewed block and the SAN3 block (two years back), 30 insurers each
         Assert.Equal(60, lines.Length)
         Assert.All(lines, Sub(f) Assert.Equal(195 + 234, f.Length))
         Assert.Equal({"2024/01/01", "13", "1", "001", "5"}, lines(0).Take(5))
@@ -70,7 +74,7 @@ Public Class NoufuChkTests
         Assert.Equal("4", lines(0)(195 + 82 - 4))
         Assert.Equal("11", lines(0)(195 + 82 + 1 - 4))
         Assert.Equal("99", lines(0)(195 + 225 + 11 - 4))
-        Assert.Equal({"2023/01/01", "13", "1", "001", "4", "500"}, lines(30).Take(6))
+        Assert.Equal({"2022/01/01", "13", "1", "001", "4", "500"}, lines(30).Take(6))
         Assert.Equal("", lines(30)(6))
     End Sub
 
