@@ -9,14 +9,6 @@ Public Class UfdMenuTests
         Return b.Open("/BELVETRO/UFDMENU.aspx")
     End Function
 
-    Private Shared Function Changes(ParamArray pairs() As String) As Dictionary(Of String, String)
-        Dim d As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 1 Step 2
-            d(pairs(i)) = pairs(i + 1)
-        Next
-        Return d
-    End Function
-
     <Fact>
     Public Sub OpenShowsTheYearsThePrefectureAndItsInsurersDownTheColumns()
         Dim b = OpenMenu()
