@@ -21,6 +21,13 @@ http {
   access_log off;
   client_body_temp_path $run;
   fastcgi_temp_path $run;
+  # Seen here: fastcgi-mono-server4 now and then ends a request with no output (nginx: "upstream sent
+  # unexpected FastCGI record: 3"; its log: a thread abort that Thread.ResetAbort finds no abort for).
+  # Such a request is sent once more.
+  upstream mono {
+    server 127.0.0.1:9000 max_fails=0;
+    server 127.0.0.1:9000 max_fails=0;
+  }
   server {
     listen 127.0.0.1:8080;
     root $top;
@@ -29,7 +36,8 @@ http {
       include /etc/nginx/fastcgi_params;
       fastcgi_param PATH_INFO "";
       fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
-      fastcgi_pass 127.0.0.1:9000;
+      fastcgi_pass mono;
+      fastcgi_next_upstream error invalid_header non_idempotent;
     }
   }
 }
