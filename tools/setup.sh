@@ -20,4 +20,3 @@ PGOPTIONS=--client-min-messages=warning PGPASSWORD=kokuho psql -h localhost -U k
 cp "$top/db/odbc.ini" /etc/odbc.ini
 work=$(sed -n 's/.*key="WorkPath" value="\([^"]*\)".*/\1/p' "$top/src/Web.config")
 mkdir -p "$work"
-chmod 777 "$work"
