@@ -4,9 +4,9 @@ Public Class NoufuChkTests
         Encoding.RegisterProvider(CodePagesEncodingProvider.Instance)
     End Sub
 
-    ''' <summary>Menu, 実行, Yes: the check screen for the 30 insurers ticked at open.</summary>
-    Private Shared Function OpenCheckScreen() As Browser
-        Return UfdMenuTests.OpenMenu().Post("指定された条件で実行します").Post("Button2").RunSteps()
+    ''' <summary>Menu, 実行 (with changes to the menu's fields), Yes: the check screen for the 30 insurers ticked at open.</summary>
+    Private Shared Function OpenCheckScreen(Optional changes As Dictionary(Of String, String) = Nothing) As Browser
+        Return UfdMenuTests.OpenMenu().Post("指定された条件で実行します", changes).Post("Button2").RunSteps()
     End Function
 
     <Fact>
@@ -54,9 +54,7 @@ Public Class NoufuChkTests
 
     <Fact>
     Public Sub GoOnWritesAndSendsTheLinkageFileWithTheTickedEarlierYears()
-        Dim b = UfdMenuTests.OpenMenu()
-        b.Post("指定された条件で実行します", New Dictionary(Of String, String) From {{"SAN2", ""}, {"SAN3", "on"}})
-        b.Post("Button2").RunSteps().Post("終了").RunSteps()
+        Dim b = OpenCheckScreen(New Dictionary(Of String, String) From {{"SAN2", ""}, {"SAN3", "on"}}).Post("終了").RunSteps()
         Assert.Equal("　　　　連携データの作成を続けますか？", b.Text("確認MES1"))
         Assert.Equal("10", b.Field("確認番号"))
         b.Post("Button2").RunSteps()
