@@ -54,7 +54,7 @@ Public Class ClsCommon
         Dim SQL As String = "SELECT " & pItem & " FROM " & pTable
         If pCond <> "" Then SQL &= " WHERE " & pCond
         Using db As New OdbcDbIf
-            db.Connect(If(pDsn = "", "kokuho", pDsn), "kokuho", "kokuho", -1)
+            db.Connect(If(pDsn = "", "kokuho", pDsn), ConfigurationManager.AppSettings("DbUser"), ConfigurationManager.AppSettings("DbPassword"), -1)
             Using rs As OdbcDataReader = db.ExecuteSql2(SQL, -1)
                 If rs.Read() AndAlso Not rs.IsDBNull(0) Then
                     Return rs.GetValue(0).ToString()

@@ -238,7 +238,7 @@ Partial Public Class NOUFUCHK画
             End If
             ' The connection is opened only after the session checks pass. OPEN_F makes sure
             ' Disconnect runs only when Connect succeeded.
-            DB.Connect("kokuho", "kokuho", "kokuho", -1)
+            DB.Connect("kokuho", ConfigurationManager.AppSettings("DbUser"), ConfigurationManager.AppSettings("DbPassword"), -1)
             OPEN_F = True
             '表示選択有
             If KBN = 0 Then '初期
@@ -343,14 +343,20 @@ Partial Public Class NOUFUCHK画
                 SQL = SQL & " WHERE HCD = " & Val(NOUFU(2, J).Trim)
                 dr = DB.ExecuteSql2(SQL, -1)
 
-                ' When no master row matches, the name box keeps whatever text it had before.
+                ' When no master row matches, the name box is cleared.
                 If dr.HasRows Then
                     dr.Read()
                     TXT = DirectCast(Me.Page.FindControl("HNM" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                     If Not TXT Is Nothing Then
                         TXT.Text = dr("HNM")
                     End If
+                Else
+                    TXT = DirectCast(Me.Page.FindControl("HNM" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
+                    If Not TXT Is Nothing Then
+                        TXT.Text = ""
+                    End If
                 End If
+                dr.Close()
 
                 TXT = DirectCast(Me.Page.FindControl("UMU" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then

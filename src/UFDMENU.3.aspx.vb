@@ -377,7 +377,10 @@ Partial Public Class UFDMENU
             Catch ex As System.Threading.ThreadAbortException
 
             Catch ex As Exception
-
+                Response.ClearHeaders()
+                Response.ContentEncoding = Encoding.UTF8
+                MSG_STR.Value = ex.Message
+                MSG_KBN.Value = "1"
             End Try
         End If
 
@@ -401,9 +404,8 @@ Partial Public Class UFDMENU
 
         If 処理.Value = "出力処理" Then
             処理.Value = ""
-            出力処理()
+            If 出力処理() = True Then 処理.Value = "ダウンロード"
             実行中.Hide()
-            処理.Value = "ダウンロード"
             Exit Sub
         End If
         処理.Value = ""
@@ -452,7 +454,7 @@ Partial Public Class UFDMENU
         End If
         Try
 
-            FD.DBC.Connect("kokuho", "kokuho", "kokuho", -1)
+            FD.DBC.Connect("kokuho", ConfigurationManager.AppSettings("DbUser"), ConfigurationManager.AppSettings("DbPassword"), -1)
             bOPEN = True
 
             ' The reviewed arrays are assigned only after WORK_SET, so that call cannot replace
@@ -466,15 +468,16 @@ Partial Public Class UFDMENU
 
 
             ' SAN2 to SAN4 map to 算定区分 -1, -2 and -3. Each ticked one runs the full 納付作成 chain
-            ' again on the same FD before the single file is written. SAN1 is not read here.
+            ' again on the same FD before the single file is written, and a failed one stops the
+            ' output with no file. SAN1 is not read here.
             If SAN2.Checked = True Then
-                納付作成(FD, NENDO, -1)
+                If 納付作成(FD, NENDO, -1) = False Then Throw New Exception(MSG_STR.Value)
             End If
             If SAN3.Checked = True Then
-                納付作成(FD, NENDO, -2)
+                If 納付作成(FD, NENDO, -2) = False Then Throw New Exception(MSG_STR.Value)
             End If
             If SAN4.Checked = True Then
-                納付作成(FD, NENDO, -3)
+                If 納付作成(FD, NENDO, -3) = False Then Throw New Exception(MSG_STR.Value)
             End If
 
 
@@ -493,6 +496,7 @@ Partial Public Class UFDMENU
             ' Both outcomes are logged under 納付金算定, with the processing year given in both year
             ' fields.
             cm.Log_Put(userid.Value, NENDO, NENDO, TNAME.Text, "納付金算定", "連携データ出力処理（正常終了）", "")
+            出力処理 = True
 
         Catch ex As Exception
             cm.Log_Put(userid.Value, NENDO, NENDO, TNAME.Text, "納付金算定", "連携データ出力処理（失敗）", "")
@@ -521,7 +525,7 @@ Partial Public Class UFDMENU
 
         Try
 
-            FD.DBC.Connect("kokuho", "kokuho", "kokuho", -1)
+            FD.DBC.Connect("kokuho", ConfigurationManager.AppSettings("DbUser"), ConfigurationManager.AppSettings("DbPassword"), -1)
             bOPEN = True
 
             For i1 As Integer = 1 To 11
@@ -646,7 +650,7 @@ Partial Public Class UFDMENU
 
         Try
 
-            db1.Connect("kokuho", "kokuho", "kokuho", -1)
+            db1.Connect("kokuho", ConfigurationManager.AppSettings("DbUser"), ConfigurationManager.AppSettings("DbPassword"), -1)
             bOPEN1 = True
 
             SQL1 = ""

@@ -130,7 +130,7 @@ Partial Public Class UFDMENU
         Dim db As OdbcDbIf = New OdbcDbIf()
         Dim db_check As Boolean = False
         Try
-            db.Connect("kokuho", "kokuho", "kokuho", -1)
+            db.Connect("kokuho", ConfigurationManager.AppSettings("DbUser"), ConfigurationManager.AppSettings("DbPassword"), -1)
             ' This is set only after Connect succeeds, so Dispose runs only on a connection that
             ' opened.
             db_check = True

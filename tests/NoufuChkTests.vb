@@ -77,6 +77,15 @@ Public Class NoufuChkTests
     End Sub
 
     <Fact>
+    Public Sub AnEarlierYearThatCannotBeMadeStopsTheOutputWithNoFile()
+        ' SAN4 (2021) reads the 2020 data, whose row for insurer 1 has no month
+        Dim b = OpenCheckScreen(New Dictionary(Of String, String) From {{"SAN4", "on"}}).Post("終了").RunSteps()
+        b.Post("Button2").RunSteps()
+        Assert.False(b.ContentHeaders.Contains("Content-Disposition"))
+        Assert.StartsWith("出力失敗 納付金データ作成 ", b.Field("MSG_STR"))
+    End Sub
+
+    <Fact>
     Public Sub NoDropsTheReviewData()
         Dim b = OpenCheckScreen().Post("終了").RunSteps()
         b.Post("Button4", New Dictionary(Of String, String) From {{"YES処理", "確認画面"}})

@@ -1,5 +1,5 @@
 -- Sample data for the page tests: prefecture 13 with 32 insurers (5 and 31 are old municipalities),
--- JCY0102 rows for insurers 1 to 3 of 2023, and 納付基礎データ of 2023 and 2021.
+-- JCY0102 rows for insurers 1 to 3 of 2023, and 納付基礎データ of 2023, 2021 and 2020 (a row with no month).
 DELETE FROM 都道府県ﾏｽﾀ;
 DELETE FROM 保険者マスタ;
 DELETE FROM JCY0102;
@@ -24,4 +24,5 @@ INSERT INTO 納付基礎データ VALUES
   ('2023-01-01', 13, 2, 'GC_092', 12, 10),
   ('2023-01-01', 13, 2, 'GC_509', 1, 20),
   ('2023-01-01', 13, 32, 'GA_036', 1, 3232),
-  ('2021-01-01', 13, 1, 'GA_036', 4, 500);
+  ('2021-01-01', 13, 1, 'GA_036', 4, 500),
+  ('2020-01-01', 13, 1, 'GA_036', NULL, 700);
