@@ -344,17 +344,14 @@ Partial Public Class NOUFUCHK画
                 dr = DB.ExecuteSql2(SQL, -1)
 
                 ' When no master row matches, the name box is cleared.
+                TXT = DirectCast(Me.Page.FindControl("HNM" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If dr.HasRows Then
                     dr.Read()
-                    TXT = DirectCast(Me.Page.FindControl("HNM" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                     If Not TXT Is Nothing Then
                         TXT.Text = dr("HNM")
                     End If
-                Else
-                    TXT = DirectCast(Me.Page.FindControl("HNM" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
-                    If Not TXT Is Nothing Then
-                        TXT.Text = ""
-                    End If
+                ElseIf Not TXT Is Nothing Then
+                    TXT.Text = ""
                 End If
                 dr.Close()
 
