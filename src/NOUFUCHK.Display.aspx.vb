@@ -292,10 +292,10 @@ Partial Public Class NOUFUCHK画
         Dim SQL As String = ""
         Dim dr As System.Data.Odbc.OdbcDataReader = Nothing
         Dim Nouhin As String
-        Dim DSN As String
-        Dim GA_TUKI As Integer
+        Dim GA_TUKI As String
         Dim GC_TUKI As Integer
         Dim GE_TUKI As Integer
+        Dim GF_TUKI As Integer
         Dim GA_TUKI_idx As Integer
         NOUFU = KU.NOUFUD.NOUFU
         Dim NOUFU2(,) As String = KU.NOUFUD.NOUFU2
@@ -317,21 +317,21 @@ Partial Public Class NOUFUCHK画
                 ' An unparseable date throws, and the wrapped error at the Catch below ends the
                 ' whole page render.
                 Nouhin = Date.Parse(NOUFU(0, J)).ToString("yyyy/MM/dd")
-                DSN = Val(NOUFU(4, J)).ToString("#0")
+                GA_TUKI = Val(NOUFU(4, J)).ToString("#0")
                 ' Columns 53, 143 and 156 sit one before the monthly runs that start at 54, 144
                 ' and 157.
-                GA_TUKI = (Val(NOUFU(53, J)).ToString("#0"))
-                GC_TUKI = (Val(NOUFU(143, J)).ToString("#0"))
-                GE_TUKI = (Val(NOUFU(156, J)).ToString("#0"))
+                GC_TUKI = (Val(NOUFU(53, J)).ToString("#0"))
+                GE_TUKI = (Val(NOUFU(143, J)).ToString("#0"))
+                GF_TUKI = (Val(NOUFU(156, J)).ToString("#0"))
                 GA_TUKI_idx = 0
-                ' The month in DSN is mapped to a fiscal-month position, with April as 1. For
+                ' The month in GA_TUKI is mapped to a fiscal-month position, with April as 1. For
                 ' example, 4 becomes 1, 12 becomes 9, 1 becomes 10 and 3 becomes 12. Any other
                 ' value, including 0 from an empty column, leaves the position at 0 and every
                 ' amount shows "0 ".
-                If DSN >= 4 And DSN <= 12 Then
-                    GA_TUKI_idx = DSN - 3
-                ElseIf DSN >= 1 And DSN <= 3 Then
-                    GA_TUKI_idx = DSN + 9
+                If GA_TUKI >= 4 And GA_TUKI <= 12 Then
+                    GA_TUKI_idx = GA_TUKI - 3
+                ElseIf GA_TUKI >= 1 And GA_TUKI <= 3 Then
+                    GA_TUKI_idx = GA_TUKI + 9
                 End If
                 TXT = DirectCast(Me.Page.FindControl("HCD8" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
@@ -367,19 +367,19 @@ Partial Public Class NOUFUCHK画
                 End If
                 TXT = DirectCast(Me.Page.FindControl("GA_TUKI" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
-                    TXT.Text = DSN
+                    TXT.Text = GA_TUKI
                 End If
                 TXT = DirectCast(Me.Page.FindControl("GC_TUKI" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
-                    TXT.Text = GA_TUKI
+                    TXT.Text = GC_TUKI
                 End If
                 TXT = DirectCast(Me.Page.FindControl("GE_TUKI" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
-                    TXT.Text = GC_TUKI
+                    TXT.Text = GE_TUKI
                 End If
                 TXT = DirectCast(Me.Page.FindControl("GF_TUKI" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
-                    TXT.Text = GE_TUKI
+                    TXT.Text = GF_TUKI
                 End If
 
                 ' Each amount column is read at a base column plus the fiscal-month position, so
