@@ -301,28 +301,28 @@ Partial Public Class NOUFUCHK画
         Dim NOUFU2(,) As String = KU.NOUFUD.NOUFU2
         明細表示 = False
         Try
-            For I = 1 To 28 ''行数　
+            For i = 1 To 28 ''行数　
                 ' This turns the page number and row into an array row. For example, page 2, row 1
-                ' gives J = (2-1)*28 + 1 - 1 = 28, the 29th record.
-                J = (P - 1) * 28 + i - 1 '明細配列の読込行をアップデート
+                ' gives j = (2-1)*28 + 1 - 1 = 28, the 29th record.
+                j = (P - 1) * 28 + i - 1 '明細配列の読込行をアップデート
                 ' The loop stops at the end of the array or at the first row with no date. Any
                 ' records after a blank row are never shown.
-                If J > NOUFU.GetLength(1) - 1 Then
+                If j > NOUFU.GetLength(1) - 1 Then
                     Exit For
                 End If
                 ' Column 0 holds the date string. An empty value here marks the end of the data.
-                If NOUFU(0, J) Is Nothing OrElse NOUFU(0, J) = "" Then
+                If NOUFU(0, j) Is Nothing OrElse NOUFU(0, j) = "" Then
                     Exit For
                 End If
                 ' An unparseable date throws, and the wrapped error at the Catch below ends the
                 ' whole page render.
-                Nouhin = Date.Parse(NOUFU(0, J)).ToString("yyyy/MM/dd")
-                GA_TUKI = Val(NOUFU(4, J)).ToString("#0")
+                Nouhin = Date.Parse(NOUFU(0, j)).ToString("yyyy/MM/dd")
+                GA_TUKI = Val(NOUFU(4, j)).ToString("#0")
                 ' Columns 53, 143 and 156 sit one before the monthly runs that start at 54, 144
                 ' and 157.
-                GC_TUKI = (Val(NOUFU(53, J)).ToString("#0"))
-                GE_TUKI = (Val(NOUFU(143, J)).ToString("#0"))
-                GF_TUKI = (Val(NOUFU(156, J)).ToString("#0"))
+                GC_TUKI = (Val(NOUFU(53, j)).ToString("#0"))
+                GE_TUKI = (Val(NOUFU(143, j)).ToString("#0"))
+                GF_TUKI = (Val(NOUFU(156, j)).ToString("#0"))
                 GA_TUKI_idx = 0
                 ' The month in GA_TUKI is mapped to a fiscal-month position, with April as 1. For
                 ' example, 4 becomes 1, 12 becomes 9, 1 becomes 10 and 3 becomes 12. Any other
@@ -335,12 +335,12 @@ Partial Public Class NOUFUCHK画
                 End If
                 TXT = DirectCast(Me.Page.FindControl("HCD8" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
-                    TXT.Text = NOUFU(3, J)
+                    TXT.Text = NOUFU(3, j)
                 End If
                 SQL = ""
                 SQL = SQL & "SELECT HNM FROM 保険者マスタ"
                 ' The code goes through Val, so non-numeric text becomes 0.
-                SQL = SQL & " WHERE HCD = " & Val(NOUFU(2, J).Trim)
+                SQL = SQL & " WHERE HCD = " & Val(NOUFU(2, j).Trim)
                 dr = DB.ExecuteSql2(SQL, -1)
 
                 ' When no master row matches, the name box is cleared.
@@ -359,7 +359,7 @@ Partial Public Class NOUFUCHK画
                 If Not TXT Is Nothing Then
                     ' This shows ○ when a JCY0102 row matches the year derived from this row's
                     ' date together with its TCD and HCD, and × otherwise.
-                    If Exist(DB, 1, Decimal.Parse(NOUFU(2, J)), "JCY0102", "HCD", "NENDO='" & 日付和(Nouhin, -1, "Y") & "' AND TCD=" & Val(NOUFU(1, J)) & " AND HCD=" & Val(NOUFU(2, J))) = True Then
+                    If Exist(DB, 1, Decimal.Parse(NOUFU(2, j)), "JCY0102", "HCD", "NENDO='" & 日付和(Nouhin, -1, "Y") & "' AND TCD=" & Val(NOUFU(1, j)) & " AND HCD=" & Val(NOUFU(2, j))) = True Then
                         TXT.Text = "○"
                     Else
                         TXT.Text = "×"
@@ -391,7 +391,7 @@ Partial Public Class NOUFUCHK画
                     ' A position of 0 means the month was not in 1 to 12. The fixed "0 " is shown
                     ' instead of reading base + 0.
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU2(17 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU2(17 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -399,7 +399,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_036" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(4 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(4 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -407,7 +407,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_126" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(16 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(16 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -415,7 +415,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_127" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(28 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(28 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -423,7 +423,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_128" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(40 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(40 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -431,7 +431,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_113" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU2(4 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU2(4 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -439,7 +439,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_174" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU2(43 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU2(43 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -447,7 +447,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_176" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU2(56 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU2(56 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -455,7 +455,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GA_172" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU2(69 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU2(69 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -463,7 +463,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GC_092" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(53 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(53 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -471,7 +471,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GC_509" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(65 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(65 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -479,7 +479,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GC_461" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(77 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(77 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -487,7 +487,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GC_485" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(89 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(89 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -495,7 +495,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GE_004" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU2(30 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU2(30 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -503,7 +503,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GE_012" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(143 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(143 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -511,7 +511,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GE_016" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(169 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(169 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -519,7 +519,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GF_082" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(156 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(156 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -528,7 +528,7 @@ Partial Public Class NOUFUCHK画
                 TXT = DirectCast(Me.Page.FindControl("GF_102" & i.ToString("00")), System.Web.UI.WebControls.TextBox)
                 If Not TXT Is Nothing Then
                     If GA_TUKI_idx <> 0 Then
-                        TXT.Text = Val(NOUFU(182 + GA_TUKI_idx, J)).ToString("#,0") & " "
+                        TXT.Text = Val(NOUFU(182 + GA_TUKI_idx, j)).ToString("#,0") & " "
                     Else
                         TXT.Text = "0 "
                     End If
@@ -538,9 +538,9 @@ Partial Public Class NOUFUCHK画
             ' This second pass blanks the rows past the data. TextBox text survives postbacks in
             ' view state, so without it a short last page would still show rows from the page
             ' shown before.
-            For I = 1 To 28 ''行数　
-                J = (P - 1) * 28 + i - 1 '明細配列の読込行をアップデート
-                If J > NOUFU.GetLength(1) - 1 OrElse NOUFU(0, J) Is Nothing OrElse NOUFU(0, J) = "" Then
+            For i = 1 To 28 ''行数　
+                j = (P - 1) * 28 + i - 1 '明細配列の読込行をアップデート
+                If j > NOUFU.GetLength(1) - 1 OrElse NOUFU(0, j) Is Nothing OrElse NOUFU(0, j) = "" Then
                     TXT = DirectCast(Me.Page.FindControl("HCD8" & i.ToString("00")), System.Web.UI.WebControls.TextBox) '最終発生行をクリア
                     If Not TXT Is Nothing Then
                         TXT.Text = ""
