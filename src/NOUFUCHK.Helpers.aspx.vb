@@ -52,15 +52,15 @@ Partial Public Class NOUFUCHK画
         Sqlstr += ";"
 
         Try
-            Dim MyAdapter As OdbcDataReader
-            MyAdapter = db.ExecuteSql2(Sqlstr, -1)
+            Dim MyReader As OdbcDataReader
+            MyReader = db.ExecuteSql2(Sqlstr, -1)
 
-            If MyAdapter.HasRows = True Then
+            If MyReader.HasRows = True Then
                 If pKbn = 1 Then rtn = True Else rtn = False
             Else
                 If pKbn = 1 Then rtn = False Else rtn = True
             End If
-            MyAdapter.Dispose()
+            MyReader.Dispose()
 
         Catch ex As Exception
             Throw New Exception("Exist " + ex.Message, ex)
