@@ -355,8 +355,6 @@ Partial Public Class UFDMENU
                     Exit Try
                 End If
 
-                Dim Response As System.Web.HttpResponse = System.Web.HttpContext.Current.Response
-
                 Response.Clear()
                 Response.Buffer = True
                 Response.ContentType = "application/octet-stream"
