@@ -65,78 +65,45 @@ Partial Public Class UFDMENU
             ' All grid text boxes are display-only. Codes and names come from 保険者表示, and the "選択"
             ' marks come from MIENAI_LOAD.
             For i As Integer = 1 To 18
-                Dim o1 As TextBox = DirectCast(Page.FindControl("SEL201" & i.ToString("00")), TextBox)
-                o1.ReadOnly = True
-                Dim o2 As TextBox = DirectCast(Page.FindControl("SEL202" & i.ToString("00")), TextBox)
-                o2.ReadOnly = True
-                Dim o3 As TextBox = DirectCast(Page.FindControl("SEL203" & i.ToString("00")), TextBox)
-                o3.ReadOnly = True
-                Dim o4 As TextBox = DirectCast(Page.FindControl("SEL204" & i.ToString("00")), TextBox)
-                o4.ReadOnly = True
-                Dim o5 As TextBox = DirectCast(Page.FindControl("SEL205" & i.ToString("00")), TextBox)
-                o5.ReadOnly = True
+                DirectCast(Page.FindControl("SEL201" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL202" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL203" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL204" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL205" & i.ToString("00")), TextBox).ReadOnly = True
 
-                Dim o6 As TextBox = DirectCast(Page.FindControl("SEL206" & i.ToString("00")), TextBox)
-                o6.ReadOnly = True
-                Dim o7 As TextBox = DirectCast(Page.FindControl("SEL207" & i.ToString("00")), TextBox)
-                o7.ReadOnly = True
-                Dim o8 As TextBox = DirectCast(Page.FindControl("SEL208" & i.ToString("00")), TextBox)
-                o8.ReadOnly = True
-                Dim o9 As TextBox = DirectCast(Page.FindControl("SEL209" & i.ToString("00")), TextBox)
-                o9.ReadOnly = True
-                Dim o10 As TextBox = DirectCast(Page.FindControl("SEL210" & i.ToString("00")), TextBox)
-                o10.ReadOnly = True
-                Dim o11 As TextBox = DirectCast(Page.FindControl("SEL211" & i.ToString("00")), TextBox)
-                o11.ReadOnly = True
+                DirectCast(Page.FindControl("SEL206" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL207" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL208" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL209" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL210" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("SEL211" & i.ToString("00")), TextBox).ReadOnly = True
 
-                Dim fi01 As TextBox = DirectCast(Page.FindControl("HCD01" & i.ToString("00")), TextBox)
-                fi01.ReadOnly = True
-                Dim fi02 As TextBox = DirectCast(Page.FindControl("HCD02" & i.ToString("00")), TextBox)
-                fi02.ReadOnly = True
-                Dim fi03 As TextBox = DirectCast(Page.FindControl("HCD03" & i.ToString("00")), TextBox)
-                fi03.ReadOnly = True
-                Dim fi04 As TextBox = DirectCast(Page.FindControl("HCD04" & i.ToString("00")), TextBox)
-                fi04.ReadOnly = True
-                Dim fi05 As TextBox = DirectCast(Page.FindControl("HCD05" & i.ToString("00")), TextBox)
-                fi05.ReadOnly = True
+                DirectCast(Page.FindControl("HCD01" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD02" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD03" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD04" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD05" & i.ToString("00")), TextBox).ReadOnly = True
 
-                Dim fi06 As TextBox = DirectCast(Page.FindControl("HCD06" & i.ToString("00")), TextBox)
-                fi06.ReadOnly = True
-                Dim fi07 As TextBox = DirectCast(Page.FindControl("HCD07" & i.ToString("00")), TextBox)
-                fi07.ReadOnly = True
-                Dim fi08 As TextBox = DirectCast(Page.FindControl("HCD08" & i.ToString("00")), TextBox)
-                fi08.ReadOnly = True
-                Dim fi09 As TextBox = DirectCast(Page.FindControl("HCD09" & i.ToString("00")), TextBox)
-                fi09.ReadOnly = True
-                Dim fi10 As TextBox = DirectCast(Page.FindControl("HCD10" & i.ToString("00")), TextBox)
-                fi10.ReadOnly = True
-                Dim fi11 As TextBox = DirectCast(Page.FindControl("HCD11" & i.ToString("00")), TextBox)
-                fi11.ReadOnly = True
+                DirectCast(Page.FindControl("HCD06" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD07" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD08" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD09" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD10" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HCD11" & i.ToString("00")), TextBox).ReadOnly = True
 
 
-                Dim fn01 As TextBox = DirectCast(Page.FindControl("HNM01" & i.ToString("00")), TextBox)
-                fn01.ReadOnly = True
-                Dim fn02 As TextBox = DirectCast(Page.FindControl("HNM02" & i.ToString("00")), TextBox)
-                fn02.ReadOnly = True
-                Dim fn03 As TextBox = DirectCast(Page.FindControl("HNM03" & i.ToString("00")), TextBox)
-                fn03.ReadOnly = True
-                Dim fn04 As TextBox = DirectCast(Page.FindControl("HNM04" & i.ToString("00")), TextBox)
-                fn04.ReadOnly = True
-                Dim fn05 As TextBox = DirectCast(Page.FindControl("HNM05" & i.ToString("00")), TextBox)
-                fn05.ReadOnly = True
+                DirectCast(Page.FindControl("HNM01" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM02" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM03" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM04" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM05" & i.ToString("00")), TextBox).ReadOnly = True
 
-                Dim fn06 As TextBox = DirectCast(Page.FindControl("HNM06" & i.ToString("00")), TextBox)
-                fn06.ReadOnly = True
-                Dim fn07 As TextBox = DirectCast(Page.FindControl("HNM07" & i.ToString("00")), TextBox)
-                fn07.ReadOnly = True
-                Dim fn08 As TextBox = DirectCast(Page.FindControl("HNM08" & i.ToString("00")), TextBox)
-                fn08.ReadOnly = True
-                Dim fn09 As TextBox = DirectCast(Page.FindControl("HNM09" & i.ToString("00")), TextBox)
-                fn09.ReadOnly = True
-                Dim fn10 As TextBox = DirectCast(Page.FindControl("HNM10" & i.ToString("00")), TextBox)
-                fn10.ReadOnly = True
-                Dim fn11 As TextBox = DirectCast(Page.FindControl("HNM11" & i.ToString("00")), TextBox)
-                fn11.ReadOnly = True
+                DirectCast(Page.FindControl("HNM06" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM07" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM08" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM09" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM10" & i.ToString("00")), TextBox).ReadOnly = True
+                DirectCast(Page.FindControl("HNM11" & i.ToString("00")), TextBox).ReadOnly = True
 
             Next
             MSG.Text = "指定された条件でデータを作成します。"
