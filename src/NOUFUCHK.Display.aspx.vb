@@ -665,7 +665,7 @@ Partial Public Class NOUFUCHK画
     ''' <summary>
     ''' This leaves the list without keeping the current page.
     ''' </summary>
-    Protected Sub 戻るボタン_Click(sender As Object, e As EventArgs) Handles 終了.Click
+    Protected Sub 終了_Click(sender As Object, e As EventArgs) Handles 終了.Click
         Response.Redirect("UFDMENU.aspx")
     End Sub
 End Class
